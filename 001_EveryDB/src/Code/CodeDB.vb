@@ -54,6 +54,7 @@ Namespace Code
         Mode2
         Mode3
         Mode4
+        [String] = Mode2
     End Enum
     Public Enum EnumKigo
         Mode1
@@ -68,6 +69,7 @@ Namespace Code
         Mode2
         Mode3
         Mode4
+        [String] = Mode2
     End Enum
     ''' <summary>
     ''' With one member, Mode1 equals the default value 0, so an unassigned EnumSikaku variable
