@@ -5,15 +5,6 @@ Imports EveryDB.Util
 ''' </summary>
 Public Class SettingTests
 
-    Private Shared Function WriteSetting(ByVal password As String, ByVal connectString As String) As String
-        Dim path As String = IO.Path.GetTempFileName()
-        File.WriteAllText(path,
-            "<?xml version=""1.0""?><clsSetting><dbType>5</dbType>" &
-            "<password>" & password & "</password>" &
-            "<connectString>" & connectString & "</connectString></clsSetting>")
-        Return path
-    End Function
-
     <Fact>
     Public Sub LoadDecryptsTheMarkedPassword()
         ' AES cipher text of "CATTLE2000secret" under the key "EVERYDB".

@@ -18,6 +18,18 @@ Public Module TestDb
     End Function
 
     ''' <summary>
+    ''' Writes a settings file, in the form that EveryDBSetting.Load reads, and returns its path.
+    ''' </summary>
+    Public Function WriteSetting(ByVal password As String, ByVal connectString As String) As String
+        Dim path As String = IO.Path.GetTempFileName()
+        File.WriteAllText(path,
+            "<?xml version=""1.0""?><clsSetting><dbType>5</dbType>" &
+            "<password>" & password & "</password>" &
+            "<connectString>" & connectString & "</connectString></clsSetting>")
+        Return path
+    End Function
+
+    ''' <summary>
     ''' Opens a connection the way the program does, and empties the given tables.
     ''' </summary>
     Public Function Open(ByVal ParamArray tables As String()) As DbConnection

@@ -70,7 +70,7 @@ Public Class Form1
     End Sub
 
     Private Sub displayUMA_RACE(ByVal umaRaces As UMA_RACE(), ByVal races As RACE())
-        '通番としてレースの出現順を記録
+        '通番として全レコードの出現順を記録 (races(num) が同じレコードの RACE)
         Dim num As Integer = 0
         For Each umaRace As UMA_RACE In umaRaces
             Dim rowItem(15) As String
@@ -116,10 +116,9 @@ Public Class Form1
                 End If
 
                 gridRace.Rows.Add(row)
-
-                num += 1
             End If
 
+            num += 1
         Next
 
     End Sub
