@@ -65,9 +65,10 @@ Public Class DaoTests
     <Fact>
     Public Sub ExceuteByAdapterFillsADataTable()
         Using conn = OpenThreeHorses()
-            Dim table = New EveryDBDao(conn).ExceuteByAdapter("SELECT KettoNum FROM UMA ORDER BY KettoNum", Setting())
+            Dim dao As New EveryDBDao(conn)
+            Dim table = dao.ExceuteByAdapter("SELECT KettoNum FROM UMA ORDER BY KettoNum", Setting())
             Assert.Equal({"0001", "0002", "0003"}, table.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
-            Dim ex = Assert.Throws(Of EveryDBException)(Function() New EveryDBDao(conn).ExceuteByAdapter("SELEC broken", Setting()))
+            Dim ex = Assert.Throws(Of EveryDBException)(Function() dao.ExceuteByAdapter("SELEC broken", Setting()))
             Assert.StartsWith("EveryDBのSQL実行でエラーが発生しました。", ex.Message)
         End Using
     End Sub

@@ -46,6 +46,18 @@ Public Class Form1Tests
     End Sub
 
     ''' <summary>
+    ''' Inserts the test horse and shows a Form1 with the test database's settings file and the name.
+    ''' </summary>
+    Private Shared Function SearchFormFor(ByVal name As String) As Form1
+        InsertHorse()
+        Dim form As New Form1
+        form.Show()
+        Find(Of TextBox)(form, "txtXml").Text = WriteSetting("", ConnectString)
+        Find(Of TextBox)(form, "txtInput").Text = name
+        Return form
+    End Function
+
+    ''' <summary>
     ''' Clicks the button, and answers the modal dialog that it opens from a timer, which ticks
     ''' inside the dialog's message loop.
     ''' </summary>
@@ -95,11 +107,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub SearchFailuresShowAnErrorBox()
-        InsertHorse()
-        Using form As New Form1
-            form.Show()
-            Find(Of TextBox)(form, "txtXml").Text = WriteSetting("", ConnectString)
-            Find(Of TextBox)(form, "txtInput").Text = "いない馬"
+        Using form = SearchFormFor("いない馬")
             Assert.Equal("該当馬が見つかりませんでした。", ErrorBoxOf(form, "btnInput"))
             Find(Of TextBox)(form, "txtXml").Text = "/nonexistent/setting.xml"
             Assert.StartsWith("設定ファイルの読込に失敗しました。", ErrorBoxOf(form, "btnInput"))
@@ -109,11 +117,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub SearchShowsTheHorseAndItsResults()
-        InsertHorse()
-        Using form As New Form1
-            form.Show()
-            Find(Of TextBox)(form, "txtXml").Text = WriteSetting("", ConnectString)
-            Find(Of TextBox)(form, "txtInput").Text = "テストホース"
+        Using form = SearchFormFor("テストホース")
             Find(Of Button)(form, "btnInput").PerformClick()
 
             Assert.Equal("テストホース", Find(Of Label)(form, "txtBamei").Text)
