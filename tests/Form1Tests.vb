@@ -1,5 +1,7 @@
 Imports System.Drawing
 Imports System.Windows.Forms
+Imports EveryDB.Sql
+Imports EveryDB.Util
 Imports TestEveryDB04
 
 ''' <summary>
@@ -47,12 +49,14 @@ Public Class Form1Tests
 
     ''' <summary>
     ''' Inserts the test horse and shows a Form1 with the test database's settings file and the name.
+    ''' The settings allow one pooled connection, so a search that keeps its connection open
+    ''' leaves none for the next.
     ''' </summary>
     Private Shared Function SearchFormFor(ByVal name As String) As Form1
         InsertHorse()
         Dim form As New Form1
         form.Show()
-        Find(Of TextBox)(form, "txtXml").Text = WriteSetting("", ConnectString)
+        Find(Of TextBox)(form, "txtXml").Text = WriteSetting("", ConnectString & ";Maximum Pool Size=1;Timeout=1")
         Find(Of TextBox)(form, "txtInput").Text = name
         Return form
     End Function
@@ -136,6 +140,11 @@ Public Class Form1Tests
                           "2009/06/28|宝塚記念(G1)|芝2200|16頭|3|5|1人 |12.3|2着|騎手|57.0|480(+4)|2:24.5|34.5|5-5-4-3|-0.3"}, cells)
             Assert.Equal(Color.Red, grid.Rows(0).Cells(8).Style.BackColor)
             Assert.Equal(Color.Blue, grid.Rows(1).Cells(8).Style.BackColor)
+
+            ' The search has given its connection back.
+            Using conn = EveryDBGetConnection.create(EveryDBSetting.Load(Find(Of TextBox)(form, "txtXml").Text))
+                conn.Open()
+            End Using
         End Using
     End Sub
 

@@ -54,6 +54,7 @@ Public Class Form1
             Next
 
             displayUMA_RACE(umaRaceList, raceArray)
+            dbc.Close()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -208,7 +208,7 @@ Public Class CodeJyuryo
         hash.Add("1", New String() {"ハンデ", "HANDICAP"})
         hash.Add("2", New String() {"別定", "SPECIAL WEIGHT"})
         hash.Add("3", New String() {"馬齢", "WEIGHT FOR AGE"})
-        hash.Add("4", New String() {"定量", "SPECIAL WEIGHT"})
+        hash.Add("4", New String() {"定量", "SET WEIGHT"})
 
 
     End Sub

@@ -166,7 +166,7 @@ Namespace Code
             hash.Add("A03", New String() {"(混合)[指定]", "MIX DES"})
             hash.Add("A04", New String() {"(混合)(特指)", "MIX SD"})
             hash.Add("A10", New String() {"(混合) 牡", "MIX C"})
-            hash.Add("A11", New String() {"(混合) 牡 (指定)", "MIX C"})
+            hash.Add("A11", New String() {"(混合) 牡 (指定)", "MIX C DSN"})
             hash.Add("A13", New String() {"(混合) 牡 [指定]", "MIX C DES"})
             hash.Add("A14", New String() {"(混合) 牡 (特指)", "MIX C SD"})
             hash.Add("A20", New String() {"(混合) 牝", "MIX F&M"})
