@@ -15,21 +15,21 @@ Public Class EveryDBGetAdapter
         ' DbType 1 and 2 both build a SqlClient adapter. 3 and every other unlisted value fall
         ' through to ODBC.
         Select Case setting.DbType
-            Case 1  'SQL Server
+            Case Code.EveryDBDbType.DB_TYPE_SQL  'SQL Server
                 ' The connection is left closed. DbDataAdapter.Fill opens a closed connection and
                 ' closes it again afterwards. Nothing here disposes the connection or the command.
                 Dim conn = New SqlClient.SqlConnection(setting.ConnectString)
                 Dim command = New SqlClient.SqlCommand(sqlStr, conn)
                 Return New SqlClient.SqlDataAdapter(command)
-            Case 2  'SQL Server(TRUST)
+            Case Code.EveryDBDbType.DB_TYPE_EXPRESS  'SQL Server(TRUST)
                 Dim conn = New SqlClient.SqlConnection(setting.ConnectString)
                 Dim command = New SqlClient.SqlCommand(sqlStr, conn)
                 Return New SqlClient.SqlDataAdapter(command)
-            Case 4  'Oracle
+            Case Code.EveryDBDbType.DB_TYPE_ORACLE  'Oracle
                 Dim conn = New OracleClient.OracleConnection(setting.ConnectString)
                 Dim command = New OracleClient.OracleCommand(sqlStr, conn)
                 Return New OracleClient.OracleDataAdapter(command)
-            Case 5  'PostgreSQL
+            Case Code.EveryDBDbType.DB_TYPE_POSGRE  'PostgreSQL
                 Dim conn = New Npgsql.NpgsqlConnection(setting.ConnectString)
                 Dim command = New Npgsql.NpgsqlCommand(sqlStr, conn)
                 Return New Npgsql.NpgsqlDataAdapter(command)

@@ -11,13 +11,13 @@ Public Class EveryDBGetConnection
         ' This is the same DbType mapping as the adapter: 1 and 2 give SqlClient, and any unlisted
         ' value gives ODBC.
         Select Case setting.DbType
-            Case 1  'SQL Server
+            Case Code.EveryDBDbType.DB_TYPE_SQL  'SQL Server
                 conn = New SqlClient.SqlConnection()
-            Case 2  'SQL Server(TRUST)
+            Case Code.EveryDBDbType.DB_TYPE_EXPRESS  'SQL Server(TRUST)
                 conn = New SqlClient.SqlConnection()
-            Case 4  'Oracle
+            Case Code.EveryDBDbType.DB_TYPE_ORACLE  'Oracle
                 conn = New OracleClient.OracleConnection()
-            Case 5  'PostgreSQL
+            Case Code.EveryDBDbType.DB_TYPE_POSGRE  'PostgreSQL
                 conn = New Npgsql.NpgsqlConnection()
             Case Else   'ODBC
                 conn = New Odbc.OdbcConnection()
