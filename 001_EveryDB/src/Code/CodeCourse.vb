@@ -27,13 +27,10 @@ Public Class CodeCourse
         ' The Hashtable indexer returns Nothing for a key it does not hold, such as "5" instead of
         ' "05" or a lowercase letter, and the indexing below then throws NullReferenceException.
         Dim val As String() = CType(hash(key), String())
-        Dim retVal As String
 
         ' The numeric value of mode is the array index, so it must lie in 0 to 5; any other value
         ' throws IndexOutOfRangeException.
-        retVal = val(mode)
-
-        Return retVal
+        Return val(mode)
 
     End Function
 

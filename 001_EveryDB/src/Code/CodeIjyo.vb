@@ -12,8 +12,7 @@ Public Class CodeIjyo
     ''' </summary>
     Public Shared Function Value(ByVal key As String, ByVal mode As EnumIjyo) As String
         If hash Is Nothing Then Load()
-        Dim ret As String = CType(hash(key), String())(mode)
-        Return ret
+        Return CType(hash(key), String())(mode)
     End Function
 
     Private Shared Sub Load()

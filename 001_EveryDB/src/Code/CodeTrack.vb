@@ -16,8 +16,7 @@ Public Class CodeTrack
     ''' </summary>
     Public Shared Function Value(ByVal key As String, ByVal mode As EnumTrack) As String
         If hash Is Nothing Then Load()
-        Dim ret As String = CType(hash(key), String())(mode)
-        Return ret
+        Return CType(hash(key), String())(mode)
     End Function
 
     ''' <summary>
