@@ -19,11 +19,11 @@ Namespace Code
 
             ' Keys must match exactly and case-sensitively, so "01" does not find "1". An unknown
             ' key gives Nothing here, and the next line then throws a NullReferenceException.
-            Dim keys() As String = hash(key)
+            Dim arrStr() As String = hash(key)
 
             ' A mode at or beyond the row length throws an IndexOutOfRangeException. Weekday rows
             ' have five entries.
-            Value = keys(mode)
+            Value = arrStr(mode)
         End Function
 
         ''' <summary>
@@ -59,9 +59,9 @@ Namespace Code
         Public Shared Function Value(ByVal key As String, ByVal mode As EnumGrade) As String
             If hash Is Nothing Then Load()
 
-            Dim keys() As String = hash(key)
+            Dim arrStr() As String = hash(key)
 
-            Value = keys(mode)
+            Value = arrStr(mode)
         End Function
 
         ''' <summary>
@@ -92,9 +92,9 @@ Namespace Code
         Public Shared Function Value(ByVal key As String, ByVal mode As EnumSyubetu) As String
             If hash Is Nothing Then Load()
 
-            Dim keys() As String = hash(key)
+            Dim arrStr() As String = hash(key)
 
-            Value = keys(mode)
+            Value = arrStr(mode)
         End Function
 
         ''' <summary>
@@ -128,9 +128,9 @@ Namespace Code
         Public Shared Function Value(ByVal key As String, ByVal mode As EnumKigo) As String
             If hash Is Nothing Then Load()
 
-            Dim keys() As String = hash(key)
+            Dim arrStr() As String = hash(key)
 
-            Value = keys(mode)
+            Value = arrStr(mode)
         End Function
 
         ''' <summary>

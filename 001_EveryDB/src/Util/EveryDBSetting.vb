@@ -41,32 +41,32 @@ Public Class EveryDBSetting
             ' file leave Nothing or 0.
             Dim serializer = New XmlSerializer(GetType(clsSetting))
             fs = New FileStream(xmlPath, FileMode.Open)
-            Dim option1 = CType(serializer.Deserialize(fs), clsSetting)
+            Dim xmlSetting = CType(serializer.Deserialize(fs), clsSetting)
             Dim setting As New EveryDBSetting()
-            setting.ListNormal = option1.listNormal
-            setting.ListThisweek = option1.listThisweek
-            setting.ListSetup = option1.listSetup
-            setting.ListSpeed = option1.listSpeed
-            setting.LOption = option1.lOption
-            setting.FromTime = option1.fromTime
-            setting.BetweenNormal = option1.betweenNormal
+            setting.ListNormal = xmlSetting.listNormal
+            setting.ListThisweek = xmlSetting.listThisweek
+            setting.ListSetup = xmlSetting.listSetup
+            setting.ListSpeed = xmlSetting.listSpeed
+            setting.LOption = xmlSetting.lOption
+            setting.FromTime = xmlSetting.fromTime
+            setting.BetweenNormal = xmlSetting.betweenNormal
 
-            setting.DbType = option1.dbType
-            setting.Server = option1.server
-            setting.Port = option1.port
-            setting.Database = option1.database
-            setting.DataSource = option1.dataSource
-            setting.User = option1.user
+            setting.DbType = xmlSetting.dbType
+            setting.Server = xmlSetting.server
+            setting.Port = xmlSetting.port
+            setting.Database = xmlSetting.database
+            setting.DataSource = xmlSetting.dataSource
+            setting.User = xmlSetting.user
             ' Only Password and the two connection strings go through DecryptPassword. Every other
             ' value is copied as read.
-            setting.Password = DecryptPassword(option1.password)
-            setting.FilePath = option1.filePath
-            setting.Dsn = option1.dsn
-            setting.Encode = option1.encode
-            setting.ConnectString = DecryptPassword(option1.connectString)
-            setting.ConnectStringDb = DecryptPassword(option1.connectStringDb)
-            setting.IsOriginal = option1.isOriginal
-            setting.OriginalStr = option1.originalStr
+            setting.Password = DecryptPassword(xmlSetting.password)
+            setting.FilePath = xmlSetting.filePath
+            setting.Dsn = xmlSetting.dsn
+            setting.Encode = xmlSetting.encode
+            setting.ConnectString = DecryptPassword(xmlSetting.connectString)
+            setting.ConnectStringDb = DecryptPassword(xmlSetting.connectStringDb)
+            setting.IsOriginal = xmlSetting.isOriginal
+            setting.OriginalStr = xmlSetting.originalStr
             Return setting
 
         Catch ex As Exception
